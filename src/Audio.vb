@@ -1,0 +1,3 @@
+Public Class Audio
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Blogger
+
+End Class

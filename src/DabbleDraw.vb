@@ -1,0 +1,3 @@
+Public Class DabbleDraw
+
+End Class

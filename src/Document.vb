@@ -1,0 +1,3 @@
+Public Class Document
+
+End Class

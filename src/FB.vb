@@ -1,0 +1,3 @@
+Public Class FB
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ItvPlayerForm
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Lovefilm
+
+End Class

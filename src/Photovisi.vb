@@ -1,0 +1,3 @@
+Public Class Photovisi
+
+End Class

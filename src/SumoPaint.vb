@@ -1,0 +1,3 @@
+Public Class SumoPaint
+
+End Class

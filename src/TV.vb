@@ -1,0 +1,3 @@
+Public Class TV
+
+End Class

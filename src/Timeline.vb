@@ -1,0 +1,3 @@
+Public Class Timeline
+
+End Class

@@ -1,0 +1,3 @@
+Public Class VoiceForm
+
+End Class

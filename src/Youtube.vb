@@ -1,0 +1,3 @@
+Public Class Youtube
+
+End Class

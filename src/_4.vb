@@ -1,0 +1,3 @@
+Public Class _4
+
+End Class

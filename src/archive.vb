@@ -1,0 +1,3 @@
+Public Class archive
+
+End Class

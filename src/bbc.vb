@@ -1,0 +1,3 @@
+Public Class bbc
+
+End Class

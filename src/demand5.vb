@@ -1,0 +1,3 @@
+Public Class demand5
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ebook
+
+End Class

@@ -1,0 +1,3 @@
+Public Class image
+
+End Class

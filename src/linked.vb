@@ -1,0 +1,3 @@
+Public Class linked
+
+End Class

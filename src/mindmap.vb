@@ -1,0 +1,3 @@
+Public Class mindmap
+
+End Class

@@ -1,0 +1,3 @@
+Public Class myspace
+
+End Class

@@ -1,0 +1,3 @@
+Public Class netflix
+
+End Class

@@ -1,0 +1,3 @@
+Public Class twitter
+
+End Class

@@ -1,0 +1,3 @@
+Public Class video
+
+End Class

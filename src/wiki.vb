@@ -1,0 +1,3 @@
+Public Class wiki
+
+End Class
