@@ -20,8 +20,8 @@ Public Class enyryptur
     End Sub
 
     ''' <summary>
-    ''' AES with its key and IV derived from the password. A wrong password fails the padding
-    ''' check of the last block, so no file is written.
+    ''' AES with its key and IV derived from the password. A wrong password almost always fails the
+    ''' padding check of the last block (about one in 256 passes it), and then no file is written.
     ''' </summary>
     Private Sub Crypt(ByVal Encrypt As Boolean, ByVal Target As String)
         If TextBox1.Text = "" Or TextBox2.Text = "" Then
