@@ -159,7 +159,9 @@ Public Class Form2
             OpenFileDialog1.ShowDialog()
             ' GDI+ keeps the chosen file open for as long as the Image is in use. The StretchImage
             ' mode set in the designer scales it to fill the whole form.
+            Dim previous As System.Drawing.Image = PictureBox1.Image
             PictureBox1.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+            If previous IsNot Nothing Then previous.Dispose()
         Catch ex As Exception
 
         End Try

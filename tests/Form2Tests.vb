@@ -31,6 +31,27 @@ Friend Module Launcher
         Return condition()
     End Function
 
+    ''' <summary>
+    ''' Answers the next file dialog as a user would: types a new picture file's path and presses Open.
+    ''' </summary>
+    Function Answer(ByVal dialog As FileDialog) As String
+        dialog.InitialDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        Dim path = IO.Path.Combine(dialog.InitialDirectory, "picture")
+        Using picture As New Bitmap(4, 4)
+            picture.Save(path, Imaging.ImageFormat.Png)
+        End Using
+        Dim waiter As New Timer With {.Interval = 100}
+        AddHandler waiter.Tick, Sub()
+                                    Dim shown = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(window) window.Modal)
+                                    If shown Is Nothing Then Return
+                                    waiter.Dispose()
+                                    shown.ActiveControl.Text = path
+                                    shown.AcceptButton.PerformClick()
+                                End Sub
+        waiter.Start()
+        Return path
+    End Function
+
 End Module
 
 Public Class Form2Tests
@@ -38,6 +59,21 @@ Public Class Form2Tests
     <Fact>
     Public Sub Clock_ShowsTheTimeAfterATick()
         WithForm2(Sub(main) Assert.True(Pump(Function() main.Label1.Text = CStr(TimeOfDay))))
+    End Sub
+
+    <Fact>
+    Public Sub Background_ShowsThePickedPicture_AndReleasesTheOneBefore()
+        WithForm2(Sub(main)
+                      Dim firstFile = Answer(main.OpenFileDialog1)
+                      main.BackgroundToolStripMenuItem.PerformClick()
+                      Dim first = main.PictureBox1.Image
+                      Dim secondFile = Answer(main.OpenFileDialog1)
+                      main.BackgroundToolStripMenuItem.PerformClick()
+                      Assert.NotSame(first, main.PictureBox1.Image)
+                      Assert.Throws(Of ArgumentException)(Function() first.Width)
+                      IO.Directory.Delete(IO.Path.GetDirectoryName(firstFile), True)
+                      IO.Directory.Delete(IO.Path.GetDirectoryName(secondFile), True)
+                  End Sub)
     End Sub
 
     <Theory>
