@@ -384,7 +384,7 @@ Public Class Form2
     End Sub
 
     Private Sub FileEncrypturToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileEncrypturToolStripMenuItem.Click
-        enyryptur.Show()
+        encryptur.Show()
     End Sub
 
     Private Sub AboutInterfaceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutInterfaceToolStripMenuItem.Click

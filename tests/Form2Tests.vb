@@ -128,7 +128,7 @@ Public Class Form2Tests
     <InlineData("Button12", "Doodle", "Doodle")>
     <InlineData("DoodleToolStripMenuItem", "Doodle", "Doodle")>
     <InlineData("DoodleToolStripMenuItem1", "Doodle", "Doodle")>
-    <InlineData("FileEncrypturToolStripMenuItem", "enyryptur", "File Encryptur")>
+    <InlineData("FileEncrypturToolStripMenuItem", "encryptur", "File Encryptur")>
     <InlineData("AboutInterfaceToolStripMenuItem", "about", "About LANDENEX Interface")>
     Public Sub Item_OpensItsWindow(ByVal item As String, ByVal window As String, ByVal title As String)
         WithForm2(Sub(main)

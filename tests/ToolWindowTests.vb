@@ -73,7 +73,7 @@ Public Class ToolWindowTests
     <Fact>
     Public Sub FileEncryptur_DecryptGivesBackTheFile_AndAWrongPasswordWritesNothing()
         WithForm2(Sub(main)
-                      Dim window As enyryptur = Click(main.FileEncrypturToolStripMenuItem, "enyryptur")
+                      Dim window As encryptur = Click(main.FileEncrypturToolStripMenuItem, "encryptur")
                       Dim file = IO.Path.GetTempFileName()
                       Dim original = Text.Encoding.ASCII.GetBytes("LANDENEX Interface test file")
                       IO.File.WriteAllBytes(file, original)
@@ -100,7 +100,7 @@ Public Class ToolWindowTests
     <Fact>
     Public Sub FileEncryptur_AsksForBoth_AndDecryptsAFileWithoutEncToDec()
         WithForm2(Sub(main)
-                      Dim window As enyryptur = Click(main.FileEncrypturToolStripMenuItem, "enyryptur")
+                      Dim window As encryptur = Click(main.FileEncrypturToolStripMenuItem, "encryptur")
                       Dim file = IO.Path.GetTempFileName()
                       IO.File.WriteAllText(file, "plain")
                       window.TextBox1.Text = file

@@ -1,4 +1,4 @@
-Public Class enyryptur
+Public Class encryptur
     Private Salt As Byte() = System.Text.Encoding.ASCII.GetBytes("LANDENEX Interface")
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

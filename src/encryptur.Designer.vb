@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class enyryptur
+Partial Class encryptur
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -77,7 +77,7 @@ Partial Class enyryptur
         Me.Label1.Name = "Label1"
         Me.Label1.TabIndex = 5
         '
-        'enyryptur
+        'encryptur
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -88,7 +88,7 @@ Partial Class enyryptur
         Me.Controls.Add(Me.TextBox2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.TextBox1)
-        Me.Name = "enyryptur"
+        Me.Name = "encryptur"
         Me.Text = "File Encryptur"
         Me.ResumeLayout(False)
         Me.PerformLayout()
