@@ -56,7 +56,7 @@ Partial Class Form2
         Me.DateAndTimeToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.InformationToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.BrowserToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FileBrowserToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WebBrowserToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileBrowserToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.TVToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TVCatchupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -394,16 +394,16 @@ Partial Class Form2
         '
         'BrowserToolStripMenuItem
         '
-        Me.BrowserToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileBrowserToolStripMenuItem, Me.FileBrowserToolStripMenuItem1})
+        Me.BrowserToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WebBrowserToolStripMenuItem1, Me.FileBrowserToolStripMenuItem1})
         Me.BrowserToolStripMenuItem.Name = "BrowserToolStripMenuItem"
         Me.BrowserToolStripMenuItem.Size = New System.Drawing.Size(61, 20)
         Me.BrowserToolStripMenuItem.Text = "Browser"
         '
-        'FileBrowserToolStripMenuItem
+        'WebBrowserToolStripMenuItem1
         '
-        Me.FileBrowserToolStripMenuItem.Name = "FileBrowserToolStripMenuItem"
-        Me.FileBrowserToolStripMenuItem.Size = New System.Drawing.Size(143, 22)
-        Me.FileBrowserToolStripMenuItem.Text = "Web Browser"
+        Me.WebBrowserToolStripMenuItem1.Name = "WebBrowserToolStripMenuItem1"
+        Me.WebBrowserToolStripMenuItem1.Size = New System.Drawing.Size(143, 22)
+        Me.WebBrowserToolStripMenuItem1.Text = "Web Browser"
         '
         'FileBrowserToolStripMenuItem1
         '
@@ -721,7 +721,7 @@ Partial Class Form2
     Friend WithEvents DateAndTimeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InformationToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BrowserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FileBrowserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WebBrowserToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileBrowserToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents TVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -49,7 +49,7 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Button9, WebBrowserToolStripMenuItem and FileBrowserToolStripMenuItem all open the same
+    ''' Button9, WebBrowserToolStripMenuItem and WebBrowserToolStripMenuItem1 all open the same
     ''' browser window.
     ''' </summary>
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
@@ -226,11 +226,7 @@ Public Class Form2
         Form7.Show()
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this item's text is "Web Browser". The "File Browser" entry is
-    ''' FileBrowserToolStripMenuItem1.
-    ''' </summary>
-    Private Sub FileBrowserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileBrowserToolStripMenuItem.Click
+    Private Sub WebBrowserToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebBrowserToolStripMenuItem1.Click
 
         ie.Show()
     End Sub

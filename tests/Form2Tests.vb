@@ -117,7 +117,7 @@ Public Class Form2Tests
     <InlineData("VideoConverterToolStripMenuItem", "video", "Video Converter")>
     <InlineData("Button9", "ie", "Web Browser")>
     <InlineData("WebBrowserToolStripMenuItem", "ie", "Web Browser")>
-    <InlineData("FileBrowserToolStripMenuItem", "ie", "Web Browser")>
+    <InlineData("WebBrowserToolStripMenuItem1", "ie", "Web Browser")>
     <InlineData("Button7", "Form6", "Notepad")>
     <InlineData("Button8", "pic", "Picture Viewer")>
     <InlineData("PictureViewerToolStripMenuItem", "pic", "Picture Viewer")>
