@@ -52,6 +52,21 @@ Friend Module Launcher
         Return path
     End Function
 
+    ''' <summary>
+    ''' Picks two pictures in turn with the item, and checks that the second replaces the first and releases it.
+    ''' </summary>
+    Sub PickTwice(ByVal dialog As FileDialog, ByVal item As Object, ByVal box As PictureBox)
+        Dim firstFile = Answer(dialog)
+        item.PerformClick()
+        Dim first = box.Image
+        Dim secondFile = Answer(dialog)
+        item.PerformClick()
+        Assert.NotSame(first, box.Image)
+        Assert.Throws(Of ArgumentException)(Function() first.Width)
+        IO.Directory.Delete(IO.Path.GetDirectoryName(firstFile), True)
+        IO.Directory.Delete(IO.Path.GetDirectoryName(secondFile), True)
+    End Sub
+
 End Module
 
 Public Class Form2Tests
@@ -63,17 +78,7 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub Background_ShowsThePickedPicture_AndReleasesTheOneBefore()
-        WithForm2(Sub(main)
-                      Dim firstFile = Answer(main.OpenFileDialog1)
-                      main.BackgroundToolStripMenuItem.PerformClick()
-                      Dim first = main.PictureBox1.Image
-                      Dim secondFile = Answer(main.OpenFileDialog1)
-                      main.BackgroundToolStripMenuItem.PerformClick()
-                      Assert.NotSame(first, main.PictureBox1.Image)
-                      Assert.Throws(Of ArgumentException)(Function() first.Width)
-                      IO.Directory.Delete(IO.Path.GetDirectoryName(firstFile), True)
-                      IO.Directory.Delete(IO.Path.GetDirectoryName(secondFile), True)
-                  End Sub)
+        WithForm2(Sub(main) PickTwice(main.OpenFileDialog1, main.BackgroundToolStripMenuItem, main.PictureBox1))
     End Sub
 
     <Theory>

@@ -27,15 +27,7 @@ Public Class ToolWindowTests
     Public Sub PictureViewer_ShowsThePickedPicture_AndReleasesTheOneBefore()
         WithForm2(Sub(main)
                       Dim window As pic = Click(main.Button8, "pic")
-                      Dim firstFile = Answer(window.OpenFileDialog1)
-                      window.Button1.PerformClick()
-                      Dim first = window.PictureBox1.Image
-                      Dim secondFile = Answer(window.OpenFileDialog1)
-                      window.Button1.PerformClick()
-                      Assert.NotSame(first, window.PictureBox1.Image)
-                      Assert.Throws(Of ArgumentException)(Function() first.Width)
-                      IO.Directory.Delete(IO.Path.GetDirectoryName(firstFile), True)
-                      IO.Directory.Delete(IO.Path.GetDirectoryName(secondFile), True)
+                      PickTwice(window.OpenFileDialog1, window.Button1, window.PictureBox1)
                   End Sub)
     End Sub
 
